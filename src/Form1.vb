@@ -4,7 +4,7 @@ Public Class Form1
     ''' every remove lowers it, so SelectTab(int) lands on the page just added. With one tab open,
     ''' int is 1 and the new page is index 1.
     ''' </summary>
-    Dim int As Integer = 0
+    Friend int As Integer = 0
     ''' <summary>
     ''' Reads the selected tab rather than sender, so the title and address shown come from
     ''' whichever tab is selected when a page finishes loading.
@@ -162,7 +162,7 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem8_Click(sender As Object, e As EventArgs) Handles ButtonItem8.Click
-        MessageBox.Show("New Add tab button")
+        MessageBox.Show()
     End Sub
 
     Private Sub ButtonX12_Click(sender As Object, e As EventArgs) Handles ButtonX12.Click

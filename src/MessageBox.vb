@@ -1,5 +1,4 @@
 Public Class MessageBox
-    Dim int As Integer = 0
     Public Sub New()
 
         ' This call is required by the designer.
@@ -13,10 +12,11 @@ Public Class MessageBox
 
         Dim wb As WebBrowser = New WebBrowser
         Form1.TabControl1.TabPages.Add("New Page")
-        Form1.TabControl1.SelectTab(int)
+        Form1.TabControl1.SelectTab(Form1.int)
         wb.Name = "Web Browser"
         wb.Dock = Windows.Forms.DockStyle.Fill
         Form1.TabControl1.SelectedTab.Controls.Add(wb)
+        Form1.int = Form1.int + 1
         ' The cast fails unless the selected tab's first control is a WebBrowser.
         CType(Form1.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(My.Settings.homepage)
         Me.Update()
