@@ -4,7 +4,7 @@
 ''' </summary>
 Module ChildProgram
     Function Main(args As String()) As Integer
-        Page("Home")
+        Page("Home") ' sets Ui up: the homepage and http stay on this machine
         Dim form = Sky_Browser_3.My.MyProject.Forms.Form1
         form.Show()
         Select Case args(0)
