@@ -72,6 +72,7 @@ Namespace DevComponents.DotNetBar
 
         Private Sub DrawSymbol()
             Dim size = Math.Min(Width - DropDownWidth, Height) \ 2
+            Image?.Dispose()
             If symbolText = "" OrElse size < 4 Then
                 Image = Nothing
                 Return
