@@ -77,7 +77,7 @@ Namespace Mono.WebKit
 
         Public ReadOnly Property Url As String
             Get
-                Return If(current < 0, Nothing, history(current))
+                Return If(current < 0, Nothing, Shown(history(current)))
             End Get
         End Property
 
@@ -100,8 +100,10 @@ Namespace Mono.WebKit
         End Function
 
         Public Sub Go(url As String)
-            If Not url.Contains("://") Then url = "http://" & url
-            Dim address = New Uri(url).AbsoluteUri
+            If Not url.Contains("://") Then url = If(url = "", "about:blank", "http://" & url)
+            ' Text that no address can be made of is kept as it is, and its load fails.
+            Dim parsed As Uri = Nothing
+            Dim address = If(Uri.TryCreate(url, UriKind.Absolute, parsed), parsed.AbsoluteUri, url)
             history.RemoveRange(current + 1, history.Count - current - 1)
             history.Add(address)
             current = history.Count - 1
@@ -149,13 +151,15 @@ Namespace Mono.WebKit
         End Property
 
         Private Sub Open(address As String)
-            RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(address, ""))
+            RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(Shown(address), ""))
             Threading.ThreadPool.QueueUserWorkItem(Sub() Fetch(address))
         End Sub
 
         Private Sub Fetch(address As String)
-            Dim pageTitle As String
+            Dim pageTitle As String = ""
             Try
+                ' The blank page has nothing to fetch.
+                If address = "about:blank" Then Exit Try
                 Using response = WebRequest.Create(address).GetResponse(), reader As New StreamReader(response.GetResponseStream())
                     Dim found = Regex.Match(reader.ReadToEnd(), "<title[^>]*>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
                     pageTitle = WebUtility.HtmlDecode(found.Groups(1).Value).Trim()
@@ -169,10 +173,18 @@ Namespace Mono.WebKit
 
         Private Sub Finish(address As String, pageTitle As String)
             ' A load that a later navigation has replaced is dropped.
-            If Url <> address Then Return
+            If history(current) <> address Then Return
             Title = pageTitle
-            RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(address))
-            RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(address))
+            RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(Shown(address)))
+            RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(Shown(address)))
         End Sub
+
+        ''' <summary>
+        ''' The address that the events and the document give for a page: one that no address could
+        ''' be made of shows as the blank page, which stands for its error page.
+        ''' </summary>
+        Private Shared Function Shown(address As String) As String
+            Return If(Uri.TryCreate(address, UriKind.Absolute, Nothing), address, "about:blank")
+        End Function
     End Class
 End Namespace

@@ -63,6 +63,22 @@ Public Class BrowsingTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyAddressOrWordsStillComplete()
+        Run(Sub()
+                Go("")
+                AssertShows("", "about:blank")
+                Go("hello world")
+                WaitFor(Function() Form.TabControl1.SelectedTab.Text <> "")
+                Assert.Contains("Invalid URI", Form.TabControl1.SelectedTab.Text)
+                Assert.Equal("about:blank", Form.TextBox1.Text)
+                Form.ButtonX1.PerformClick()
+                AssertShows("", "about:blank")
+                Go(Page("One"))
+                AssertShows("One Page", Page("One"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HomeButtonGoesToTheHomepage()
         Run(Sub()
                 Go(Page("One"))
