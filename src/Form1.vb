@@ -6,14 +6,14 @@ Public Class Form1
     ''' </summary>
     Friend int As Integer = 0
     ''' <summary>
-    ''' Reads the selected tab rather than sender, so the title and address shown come from
-    ''' whichever tab is selected when a page finishes loading.
+    ''' Titles the tab of the browser that finished loading, and shows its address when that tab is
+    ''' the selected one.
     ''' </summary>
     Private Sub Done(sender As Object, e As WebBrowserDocumentCompletedEventArgs)
         ' Each tab page holds its WebBrowser as Controls(0). Adding any other control to a page
         ' before it would break every cast in this form.
-        TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
-        TextBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
+        CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
+        If sender Is TabControl1.SelectedTab.Controls(0) Then TextBox1.Text = CType(sender, WebBrowser).Url.ToString
     End Sub
     Private Sub ButtonItem2_Click(sender As Object, e As EventArgs) Handles ButtonItem2.Click
         Panel4.Show()
@@ -53,7 +53,9 @@ Public Class Form1
         If TabControl1.TabPages.Count = 1 Then
             'You can not Remove the last tabpage ever.
         Else
+            Dim closed As TabPage = TabControl1.SelectedTab
             TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+            closed.Dispose()
             ' After a removal the last tab is selected, whichever tab was closed.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
             int = int - 1

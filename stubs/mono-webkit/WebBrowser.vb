@@ -172,8 +172,8 @@ Namespace Mono.WebKit
         End Sub
 
         Private Sub Finish(address As String, pageTitle As String)
-            ' A load that a later navigation has replaced is dropped.
-            If history(current) <> address Then Return
+            ' A load that a later navigation has replaced, or whose control is gone, is dropped.
+            If owner.IsDisposed OrElse history(current) <> address Then Return
             Title = pageTitle
             RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(Shown(address)))
             RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(Shown(address)))

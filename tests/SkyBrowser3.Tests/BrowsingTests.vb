@@ -91,11 +91,12 @@ Public Class BrowsingTests
     <Fact>
     Public Sub AddTabOpensASelectedTabOnTheHomepage()
         Run(Sub()
+                ' The tab is added while the first tab's page still loads, and that page titles its own tab.
                 Go(Page("One"))
-                AssertShows("One Page", Page("One"))
                 Form.AddTabToolStripMenuItem.PerformClick()
                 Assert.Equal(2, Form.TabControl1.TabPages.Count)
                 Assert.Equal(1, Form.TabControl1.SelectedIndex)
+                WaitFor(Function() Form.TabControl1.TabPages(0).Text = "One Page")
                 AssertShows("Home Page", Page("Home"))
                 Assert.Equal("One Page", Form.TabControl1.TabPages(0).Text)
             End Sub)
