@@ -1,5 +1,3 @@
-Imports DevComponents
-
 ''' <summary>
 ''' Notice window; its read-only text comes from the form resources.
 ''' </summary>

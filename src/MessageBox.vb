@@ -10,17 +10,17 @@ Public Class MessageBox
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
 
-        Dim wb As WebBrowser = New WebBrowser
+        Dim wb As New WebBrowser
         Form1.TabControl1.TabPages.Add("New Page")
         Form1.TabControl1.SelectTab(Form1.int)
         wb.Name = "Web Browser"
-        wb.Dock = Windows.Forms.DockStyle.Fill
+        wb.Dock = DockStyle.Fill
         Form1.TabControl1.SelectedTab.Controls.Add(wb)
         Form1.int = Form1.int + 1
         ' The cast fails unless the selected tab's first control is a WebBrowser.
-        CType(Form1.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(My.Settings.homepage)
+        CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.homepage)
         Me.Update()
-        CType(Form1.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Refresh()
+        CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Refresh()
 
         Me.Close()
     End Sub
