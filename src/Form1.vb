@@ -1,10 +1,10 @@
 Public Class Form1
     ''' <summary>
     ''' Holds the tab count, which is also the index the next new page gets. Every add raises it and
-    ''' every remove lowers it, so SelectTab(int) lands on the page just added. With one tab open,
-    ''' int is 1 and the new page is index 1.
+    ''' every remove lowers it, so SelectTab(tabCount) lands on the page just added. With one tab open,
+    ''' tabCount is 1 and the new page is index 1.
     ''' </summary>
-    Friend int As Integer = 0
+    Friend tabCount As Integer = 0
     ''' <summary>
     ''' Titles the tab of the browser that finished loading, and shows its address when that tab is
     ''' the selected one.
@@ -32,19 +32,19 @@ Public Class Form1
         ' call is needed.
         TabControl1.SelectedTab.Controls.Add(wb)
         AddHandler wb.DocumentCompleted, New WebBrowserDocumentCompletedEventHandler(AddressOf Done)
-        int = int + 1
+        tabCount = tabCount + 1
         CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.homepage)
     End Sub
 
     Private Sub AddTabToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddTabToolStripMenuItem.Click
         Dim wb As New WebBrowser
         TabControl1.TabPages.Add("New Page")
-        TabControl1.SelectTab(int)
+        TabControl1.SelectTab(tabCount)
         wb.Name = "Web Browser"
         wb.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(wb)
         AddHandler wb.DocumentCompleted, New WebBrowserDocumentCompletedEventHandler(AddressOf Done)
-        int = int + 1
+        tabCount = tabCount + 1
         CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.homepage)
     End Sub
 
@@ -58,7 +58,7 @@ Public Class Form1
             closed.Dispose()
             ' After a removal the last tab is selected, whichever tab was closed.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
-            int = int - 1
+            tabCount = tabCount - 1
         End If
     End Sub
 
@@ -140,12 +140,12 @@ Public Class Form1
     Private Sub ButtonItem5_Click(sender As Object, e As EventArgs) Handles ButtonItem5.Click
         Dim wb As New WebBrowser
         TabControl1.TabPages.Add("New Page")
-        TabControl1.SelectTab(int)
+        TabControl1.SelectTab(tabCount)
         wb.Name = "Web Browser"
         wb.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(wb)
         AddHandler wb.DocumentCompleted, New WebBrowserDocumentCompletedEventHandler(AddressOf Done)
-        int = int + 1
+        tabCount = tabCount + 1
         ' TextBox1 holds the address Done last wrote, so the new tab opens that same page.
         CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(TextBox1.Text)
     End Sub

@@ -12,11 +12,11 @@ Public Class MessageBox
 
         Dim wb As New WebBrowser
         Form1.TabControl1.TabPages.Add("New Page")
-        Form1.TabControl1.SelectTab(Form1.int)
+        Form1.TabControl1.SelectTab(Form1.tabCount)
         wb.Name = "Web Browser"
         wb.Dock = DockStyle.Fill
         Form1.TabControl1.SelectedTab.Controls.Add(wb)
-        Form1.int = Form1.int + 1
+        Form1.tabCount = Form1.tabCount + 1
         ' The cast fails unless the selected tab's first control is a WebBrowser.
         CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.homepage)
         Me.Update()
