@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Jobs 1 to 8 and 12: the main window's tabs and navigation.</summary>
+''' <summary>The main window's tabs and navigation.</summary>
 Public Class BrowsingTests
     Inherits MainWindowTest
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 9, 10 (its "No") and 13, in a child process of the program's main window (ChildProgram):
+''' Close Window, the beta dialog's "No" and Downloads, in a child process of the program's main window (ChildProgram):
 ''' End ends the whole process, and Mono reads the user's profile folder once, at its start.
 ''' </summary>
 Public Class ChildProgramTests

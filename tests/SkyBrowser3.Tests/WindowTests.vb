@@ -1,4 +1,4 @@
-''' <summary>Jobs 10, 11 and 14 to 19: the dock and the windows that the main window opens.</summary>
+''' <summary>The dock and the windows that the main window opens.</summary>
 Public Class WindowTests
     Inherits MainWindowTest
 
